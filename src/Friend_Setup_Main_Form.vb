@@ -2,12 +2,6 @@ Public Class Friend_Setup_Main_Form
 
     Private Sub Friend_Setup_Main_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim System_Date As Date
-
-        System_Date = Date.Now
-
-        Dim DateStr As String
-
         Dim Maximized_Monitor As Rectangle
 
         Maximized_Monitor = Screen.PrimaryScreen.WorkingArea()
@@ -71,8 +65,6 @@ Public Class Friend_Setup_Main_Form
 
         End Select
 
-        DateStr = Now
-        DateStr = Format(Now, "yyyyMMdd")
         dcProgram_Msg_Title = "［Friend of Shortcut］ Setup Version " & dcProgram_Version & " - " & dcProgram_Revision &
                          " ( " & dcProgram_key_Version & " - " & dcProgram_key_Number & " ) "
         Friend_Main_Version_Label.Text = dcProgram_Msg_Title
