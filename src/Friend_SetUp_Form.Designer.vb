@@ -36,7 +36,7 @@ Partial Class Friend_SetUp_Form
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.Setup_Vergion_Label = New System.Windows.Forms.Label()
+        Me.Setup_Version_Label = New System.Windows.Forms.Label()
         Me.Setup_MSG_Timer = New System.Windows.Forms.Timer(Me.components)
         Me.Setup_Close_Timer = New System.Windows.Forms.Timer(Me.components)
         Me.Label3 = New System.Windows.Forms.Label()
@@ -180,16 +180,16 @@ Partial Class Friend_SetUp_Form
         Me.Label5.TabIndex = 10
         Me.Label5.Text = resources.GetString("Label5.Text")
         '
-        'Setup_Vergion_Label
+        'Setup_Version_Label
         '
-        Me.Setup_Vergion_Label.AutoSize = True
-        Me.Setup_Vergion_Label.Font = New System.Drawing.Font("Meiryo UI", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.Setup_Vergion_Label.ForeColor = System.Drawing.Color.White
-        Me.Setup_Vergion_Label.Location = New System.Drawing.Point(13, 13)
-        Me.Setup_Vergion_Label.Name = "Setup_Vergion_Label"
-        Me.Setup_Vergion_Label.Size = New System.Drawing.Size(54, 17)
-        Me.Setup_Vergion_Label.TabIndex = 14
-        Me.Setup_Vergion_Label.Text = "Label3"
+        Me.Setup_Version_Label.AutoSize = True
+        Me.Setup_Version_Label.Font = New System.Drawing.Font("Meiryo UI", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.Setup_Version_Label.ForeColor = System.Drawing.Color.White
+        Me.Setup_Version_Label.Location = New System.Drawing.Point(13, 13)
+        Me.Setup_Version_Label.Name = "Setup_Version_Label"
+        Me.Setup_Version_Label.Size = New System.Drawing.Size(54, 17)
+        Me.Setup_Version_Label.TabIndex = 14
+        Me.Setup_Version_Label.Text = "Label3"
         '
         'Setup_MSG_Timer
         '
@@ -238,7 +238,7 @@ Partial Class Friend_SetUp_Form
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Setup_Password_Textbox_000)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Setup_Vergion_Label)
+        Me.Controls.Add(Me.Setup_Version_Label)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
@@ -278,7 +278,7 @@ Partial Class Friend_SetUp_Form
     Friend WithEvents Label6 As Label
     Friend WithEvents Label8 As Label
     Friend WithEvents Label5 As Label
-    Friend WithEvents Setup_Vergion_Label As Label
+    Friend WithEvents Setup_Version_Label As Label
     Private WithEvents Setup_MSG_Timer As Timer
     Private WithEvents Setup_Close_Timer As Timer
     Friend WithEvents Label3 As Label

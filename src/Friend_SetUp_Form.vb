@@ -9,7 +9,7 @@ Public Class Friend_SetUp_Form
     Private Sub Friend_SetUp_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The designer texts "Label3" and "Label2" are placeholders replaced here.
-        Setup_Vergion_Label.Text = dcProgram_Msg_Title
+        Setup_Version_Label.Text = dcProgram_Msg_Title
         Setup_Copyright_Label.Text = dcProgram_Copyright & "  " & dcProgram_Mail
 
         Setup_Password_Textbox_000.PasswordChar = "*"

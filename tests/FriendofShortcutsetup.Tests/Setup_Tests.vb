@@ -152,7 +152,7 @@ Public Class Setup_Tests
         Open_Main().Dispose()
         Using Dialog = Setup_Form
             Dialog.Show()
-            Assert.Equal(dcProgram_Msg_Title, Dialog.Setup_Vergion_Label.Text)
+            Assert.Equal(dcProgram_Msg_Title, Dialog.Setup_Version_Label.Text)
             Assert.Equal(dcProgram_Copyright & "  " & dcProgram_Mail, Dialog.Setup_Copyright_Label.Text)
             For Each Box In {Dialog.Setup_Password_Textbox_000, Dialog.Setup_Password_Textbox_001, Dialog.Setup_Password_Textbox_002}
                 Assert.Equal("*"c, Box.PasswordChar)
