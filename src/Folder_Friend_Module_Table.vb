@@ -77,7 +77,7 @@ Module Folder_Friend_Module_Table
     Public drProgram_VerKey() As String = {Guid.NewGuid().ToString(), Guid.NewGuid().ToString()}
     Public drProgram_RegKey() As String = {Guid.NewGuid().ToString()}
 
-    Public Sub Folder_Friend_Module_Table_Sub_First_Initilaize()
+    Public Sub Folder_Friend_Module_Table_Sub_First_Initialize()
 
         dcProgram_Host_Name = Environment.MachineName
         dcProgram_User_Name = Environment.UserName

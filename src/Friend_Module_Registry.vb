@@ -6,7 +6,7 @@ Module Friend_Module_Registry
     Public Const dcProgram_Registry_Key As String = "Software\Friend of Shortcut"
 
     ' レジストリ情報を読み込む。保存されたバージョンがあれば "SETUP END"、なければ "SETUP"
-    Public Sub Friend_Module_Registry_Initilaize()
+    Public Sub Friend_Module_Registry_Initialize()
 
         Using Reg_Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(dcProgram_Registry_Key)
 

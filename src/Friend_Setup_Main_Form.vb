@@ -43,9 +43,9 @@ Public Class Friend_Setup_Main_Form
         dtOption_Select_110 = 0
 
         '変数初期設定
-        Call Folder_Friend_Module_Table_Sub_First_Initilaize()
+        Call Folder_Friend_Module_Table_Sub_First_Initialize()
 
-        Call Friend_Module_Registry_Initilaize()
+        Call Friend_Module_Registry_Initialize()
 
 
         ' Any status other than these two ends the program.
