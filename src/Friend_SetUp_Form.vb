@@ -114,7 +114,7 @@ Public Class Friend_SetUp_Form
                             vbCrLf &
                             " Friend of Shortcut   Version " & dcProgram_Version & "-" & dcProgram_Revision & " (" & dcProgram_key_Version & "." & dcProgram_key_Number & "_" & dtOption_Select_00 & dtOption_Select_01 & dtOption_Select_02 & dtOption_Select_03 & ") "
 
-                Friend_Messge_OK_Form.ShowDialog()
+                Friend_Message_OK_Form.ShowDialog()
 
             Case "試用"
 
@@ -132,7 +132,7 @@ Public Class Friend_SetUp_Form
                             vbCrLf &
                             "　Friend of Shortcut   Version " & dcProgram_Version & "-" & dcProgram_Revision & " (" & dcProgram_key_Version & "." & dcProgram_key_Number & "_" & dtOption_Select_00 & dtOption_Select_01 & dtOption_Select_02 & dtOption_Select_03 & ") "
 
-                Friend_Messge_OK_Form.ShowDialog()
+                Friend_Message_OK_Form.ShowDialog()
 
                 ' Copy the running version and key into the registered fields before the save
                 ' calls below.
@@ -185,7 +185,7 @@ Public Class Friend_SetUp_Form
                                 vbCrLf &
                                 "　Friend of Shortcut   Version " & dcProgram_Version & "-" & dcProgram_Revision & " (" & dcProgram_key_Version & "." & dcProgram_key_Number & "_" & dtOption_Select_00 & dtOption_Select_01 & dtOption_Select_02 & dtOption_Select_03 & ") "
 
-                    Friend_Messge_OK_Form.ShowDialog()
+                    Friend_Message_OK_Form.ShowDialog()
 
                 Else
 
@@ -203,7 +203,7 @@ Public Class Friend_SetUp_Form
                                 vbCrLf &
                                 "　Friend of Shortcut   Version " & dcProgram_Version & "-" & dcProgram_Revision & " (" & dcProgram_key_Version & "." & dcProgram_key_Number & "_" & dtOption_Select_00 & dtOption_Select_01 & dtOption_Select_02 & dtOption_Select_03 & ") "
 
-                    Friend_Messge_OK_Form.ShowDialog()
+                    Friend_Message_OK_Form.ShowDialog()
 
                 End If
 

@@ -65,11 +65,11 @@ Public Class Setup_Tests
                     Acted = True
                     Form.BeginInvoke(Act)
                 End If
-                Dim Ok_Form = Application.OpenForms.OfType(Of Friend_Messge_OK_Form)().FirstOrDefault()
+                Dim Ok_Form = Application.OpenForms.OfType(Of Friend_Message_OK_Form)().FirstOrDefault()
                 If Ok_Form IsNot Nothing AndAlso Ok_Form.Visible Then
-                    Summary = Ok_Form.Friend_Messge_OK_Label.Text
-                    Summary_Fits = Ok_Form.ClientRectangle.Contains(Ok_Form.Friend_Messge_OK_Label.Bounds)
-                    Ok_Form.Friend_Messge_OK_Button.PerformClick()
+                    Summary = Ok_Form.Friend_Message_OK_Label.Text
+                    Summary_Fits = Ok_Form.ClientRectangle.Contains(Ok_Form.Friend_Message_OK_Label.Bounds)
+                    Ok_Form.Friend_Message_OK_Button.PerformClick()
                 End If
                 If (Date.Now - Started).TotalSeconds > 10 Then
                     Timed_Out = True
