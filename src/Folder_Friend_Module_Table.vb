@@ -28,7 +28,7 @@ Module Folder_Friend_Module_Table
     Public dcProgram_User_Name As String                                ' ユーザ名
     Public dcProgram_Msg_Title As String                                ' バージョン表示
     Public dcProgram_key_Status As String                               ' SETUP / SETUP END / 承認 / 試用 / CANCEL / PASSWORD
-    Public dcProgram_Debag_Mode As Integer
+    Public dcProgram_Debug_Mode As Integer
 
     ' ━━ レジストリに保存されたバージョン ━━
     Public dcProgram_Reg_Version As String

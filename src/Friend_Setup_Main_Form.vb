@@ -38,7 +38,7 @@ Public Class Friend_Setup_Main_Form
         End If
 
         dtMain_Form_Mode = "INIT"
-        dcProgram_Debag_Mode = 0                                           'デバック　S:デバック、else:通常
+        dcProgram_Debug_Mode = 0                                           'デバック　S:デバック、else:通常
 
         dtOption_Select_110 = 0
 
