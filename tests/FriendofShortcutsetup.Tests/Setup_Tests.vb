@@ -84,7 +84,7 @@ Public Class Setup_Tests
         Return GetType(Friend_SetUp_Form).GetField("_Setup_MSG_Timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Form)
     End Function
 
-    ' Jobs 1 and 2: labels, centring, folders, and the licence gate from the saved record.
+    ' Labels, centring, folders, and the licence gate from the saved record.
     <Theory>
     <InlineData(False, 0, 0, False)>
     <InlineData(True, 1, 1, True)>
@@ -112,7 +112,6 @@ Public Class Setup_Tests
         End Using
     End Sub
 
-    ' Job 3.
     <Fact>
     Public Sub Cancel_on_the_main_window_ends_the_program()
         Dim Main_Form As New Friend_Setup_Main_Form
@@ -124,7 +123,6 @@ Public Class Setup_Tests
         Assert.False(Main_Form.Visible)
     End Sub
 
-    ' Job 4.
     <Fact>
     Public Sub Install_opens_the_setup_dialog_and_the_program_ends_when_it_closes()
         Save_Record(1, 1)
@@ -146,7 +144,6 @@ Public Class Setup_Tests
         Assert.False(Main_Form.Visible)
     End Sub
 
-    ' Job 5.
     <Fact>
     Public Sub Setup_dialog_opens_with_its_labels_and_three_empty_masked_boxes()
         Open_Main().Dispose()
@@ -161,7 +158,7 @@ Public Class Setup_Tests
         End Using
     End Sub
 
-    ' Job 6: no typed number matches the licence tables, not even three empty boxes.
+    ' No typed number matches the licence tables, not even three empty boxes.
     <Theory>
     <InlineData("1234", "5678", "999999")>
     <InlineData("", "", "")>
@@ -188,7 +185,7 @@ Public Class Setup_Tests
         Return If(Height >= 68 * 15 + 10, 2, If(Height >= 68 * 12 + 10, 1, 0))
     End Function
 
-    ' Job 7: the test begins behind the licence check, with the state that a match sets.
+    ' The test begins behind the licence check, with the state that a match sets.
     <Fact>
     Public Sub Approval_shows_the_summary_then_saves_the_record_and_closes()
         Open_Main().Dispose()
@@ -214,7 +211,6 @@ Public Class Setup_Tests
         End Using
     End Sub
 
-    ' Job 8.
     <Fact>
     Public Sub Trial_shows_the_summary_then_saves_an_unlicensed_record_read_back_on_the_next_start()
         Open_Main().Dispose()
@@ -239,7 +235,7 @@ Public Class Setup_Tests
         End Using
     End Sub
 
-    ' Jobs 9 and 10: the cancel summary reaches the summary dialog whole, OK closes it, nothing is saved.
+    ' The cancel summary reaches the summary dialog whole, OK closes it, nothing is saved.
     <Fact>
     Public Sub Cancel_shows_the_whole_summary_until_OK_then_closes_without_saving()
         Open_Main().Dispose()
